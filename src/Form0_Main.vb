@@ -1,0 +1,306 @@
+Imports System.Windows.Forms
+Imports System.ComponentModel
+
+
+Partial Public Class Form0_Main
+    Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
+    ''' <summary>
+    ''' WithEvents lets Handles clauses bind to these fields. Assigning another control to a field
+    ''' detaches its handlers from the old control and attaches them to the new one.
+    ''' </summary>
+    Friend WithEvents ComPortBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents BaudRateBox1 As System.Windows.Forms.GroupBox
+    ''' <summary>
+    ''' Each printer has the same set of controls, with the printer number in the prefix, Prn1_ to
+    ''' Prn4_. When a control is added for one printer, keep the four sets matched.
+    ''' </summary>
+    Friend WithEvents Prn1_57600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn1_38400 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn1_19200 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn1_9600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn1_4800 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn1_2400 As System.Windows.Forms.RadioButton
+    Friend WithEvents PrnModelBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Prn1_FP90 As System.Windows.Forms.RadioButton
+    Friend WithEvents PrnModelBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Prn2_FP90 As System.Windows.Forms.RadioButton
+    Friend WithEvents BaudRateBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents PrnModelBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Prn3_FP90 As System.Windows.Forms.RadioButton
+    Friend WithEvents BaudRateBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents PrnModelBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Prn4_FP90 As System.Windows.Forms.RadioButton
+    Friend WithEvents BaudRateBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Prn2_57600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn2_38400 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn2_19200 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn2_9600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn2_4800 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn2_2400 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_57600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_38400 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_19200 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_9600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_4800 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_2400 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_57600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_38400 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_19200 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_9600 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_4800 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_2400 As System.Windows.Forms.RadioButton
+    Friend WithEvents ExitButtom As System.Windows.Forms.Button
+    Friend WithEvents ApplyButton As System.Windows.Forms.Button
+    Friend WithEvents OkButton As System.Windows.Forms.Button
+    Friend WithEvents FileNamelbl As System.Windows.Forms.Label
+    Friend WithEvents DeleteInputFile As System.Windows.Forms.CheckBox
+    Friend WithEvents Prn1_Installed As System.Windows.Forms.CheckBox
+    Friend WithEvents Prn2_Installed As System.Windows.Forms.CheckBox
+    Friend WithEvents Prn3_Installed As System.Windows.Forms.CheckBox
+    Friend WithEvents Prn4_Installed As System.Windows.Forms.CheckBox
+    Friend WithEvents EnableMsgBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CashNumBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CashId1 As System.Windows.Forms.TextBox
+    Friend WithEvents ComBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CashNumBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents CashId2 As System.Windows.Forms.TextBox
+    Friend WithEvents CashId3 As System.Windows.Forms.TextBox
+    Friend WithEvents CashNumBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents CashId4 As System.Windows.Forms.TextBox
+    Friend WithEvents ComBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents TcpIpAddr1 As System.Windows.Forms.GroupBox
+    ''' <summary>
+    ''' Any string can be typed into the address boxes, so their text may not be a well-formed
+    ''' address.
+    ''' </summary>
+    Friend WithEvents TextTcpIpAddr1 As System.Windows.Forms.TextBox
+    Friend WithEvents TcpIpAddr2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextTcpIpAddr2 As System.Windows.Forms.TextBox
+    Friend WithEvents TcpIpAddr3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextTcpIpAddr3 As System.Windows.Forms.TextBox
+    Friend WithEvents CashNumBox3 As System.Windows.Forms.GroupBox
+    ''' <summary>
+    ''' A TextBox holds free text. Nothing in the control's type limits the port boxes to digits or
+    ''' to a valid port range.
+    ''' </summary>
+    Friend WithEvents TextTcpIpPort1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextTcpIpPort2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextTcpIpPort3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextTcpIpPort4 As System.Windows.Forms.TextBox
+    Friend WithEvents LanSelect1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComSelect1 As System.Windows.Forms.RadioButton
+    Friend WithEvents LanSelect2 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComSelect2 As System.Windows.Forms.RadioButton
+    Friend WithEvents LanSelect3 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComSelect3 As System.Windows.Forms.RadioButton
+    Friend WithEvents LanSelect4 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComSelect4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TcpIpPortBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TcpIpPortBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TcpIpPortBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TcpIpPortBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ExtensionBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ExtensionXml As System.Windows.Forms.RadioButton
+    Friend WithEvents ExtensionTxt As System.Windows.Forms.RadioButton
+    Friend WithEvents SepSemiColon As System.Windows.Forms.RadioButton
+    Friend WithEvents SepSlash As System.Windows.Forms.RadioButton
+    Friend WithEvents SepBackSlash As System.Windows.Forms.RadioButton
+    Friend WithEvents SepStar As System.Windows.Forms.RadioButton
+    Friend WithEvents SepColon As System.Windows.Forms.RadioButton
+    Friend WithEvents SeparatorBox As System.Windows.Forms.GroupBox
+    Friend WithEvents InputFileName As System.Windows.Forms.TextBox
+    Friend WithEvents InputFilePath As System.Windows.Forms.TextBox
+    Friend WithEvents FilePathlbl As System.Windows.Forms.Label
+    Friend WithEvents FileCheckBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckModeBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckEnabled As System.Windows.Forms.CheckBox
+    Friend WithEvents lblCheckMode As System.Windows.Forms.Label
+    Friend WithEvents txtExtCheck As System.Windows.Forms.TextBox
+    Friend WithEvents lblExtCheck As System.Windows.Forms.Label
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TcpIpAddr4 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextTcpIpAddr4 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents OutputLogBox As System.Windows.Forms.GroupBox
+    Friend WithEvents InputLogBox As System.Windows.Forms.GroupBox
+    Friend WithEvents OutputFileBox As System.Windows.Forms.GroupBox
+    Friend WithEvents OutputLogFileManagement As System.Windows.Forms.CheckBox
+    Friend WithEvents InputLogFileManagement As System.Windows.Forms.CheckBox
+    Friend WithEvents InputLogFilePath As System.Windows.Forms.TextBox
+    Friend WithEvents OutputFileManagement As System.Windows.Forms.CheckBox
+    Friend WithEvents OutputFilePath As System.Windows.Forms.TextBox
+    Friend WithEvents OutputLogFilePath As System.Windows.Forms.TextBox
+    Friend WithEvents lblOutputFilePath As System.Windows.Forms.Label
+    Friend WithEvents lblInputLogFilePath As System.Windows.Forms.Label
+    Friend WithEvents lblOutputLogFilePath As System.Windows.Forms.Label
+    Friend WithEvents lblInputLogFileName As System.Windows.Forms.Label
+    Friend WithEvents InputLogFileName As System.Windows.Forms.TextBox
+    Friend WithEvents lblOutputLogFileName As System.Windows.Forms.Label
+    Friend WithEvents OutputLogFileExt As System.Windows.Forms.TextBox
+    Friend WithEvents InputLogFileExt As System.Windows.Forms.TextBox
+    Friend WithEvents lblInputLogFileExt As System.Windows.Forms.Label
+    Friend WithEvents lblOutputLogFileExt As System.Windows.Forms.Label
+    Friend WithEvents OutputLogFileName As System.Windows.Forms.TextBox
+    Friend WithEvents LogFileSize As System.Windows.Forms.TextBox
+    Friend WithEvents lblLogFileSize As System.Windows.Forms.Label
+    Friend WithEvents Prn1_FP260 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn1_FP81 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn1_FP90II As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn2_FP260 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn2_FP81 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn2_FP90II As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_FP260 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_FP81 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn3_FP90II As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_FP260 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_FP81 As System.Windows.Forms.RadioButton
+    Friend WithEvents Prn4_FP90II As System.Windows.Forms.RadioButton
+    Friend WithEvents ZrepLogBox As System.Windows.Forms.GroupBox
+    Friend WithEvents lblClosureLogFileExt As System.Windows.Forms.Label
+    Friend WithEvents ClosureLogFileExt As System.Windows.Forms.TextBox
+    Friend WithEvents lblclosureLogFileName As System.Windows.Forms.Label
+    Friend WithEvents ClosureLogFileName As System.Windows.Forms.TextBox
+    Friend WithEvents ClosureLogFilePath As System.Windows.Forms.TextBox
+    Friend WithEvents ClosureLogFileManagement As System.Windows.Forms.CheckBox
+    Friend WithEvents lblClosureLogFilePath As System.Windows.Forms.Label
+    Friend WithEvents SepPipe As System.Windows.Forms.RadioButton
+    Friend WithEvents EnaNearToEndPaperMsg As System.Windows.Forms.CheckBox
+    Friend WithEvents FileCheckRequired As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents checkEFTPOS As System.Windows.Forms.CheckBox
+    Friend WithEvents selEFTPOS As System.Windows.Forms.GroupBox
+    Friend WithEvents querciaEFTPOS As System.Windows.Forms.RadioButton
+    Friend WithEvents otherEFTPOS As System.Windows.Forms.RadioButton
+    Friend WithEvents qPayCommParam As System.Windows.Forms.GroupBox
+    Friend WithEvents tcpIpAddressBox As System.Windows.Forms.GroupBox
+    Friend WithEvents tcpIpPortBox As System.Windows.Forms.GroupBox
+    Friend WithEvents qpayTcpIpAddress As System.Windows.Forms.TextBox
+    Friend WithEvents qpayTcpIpPort As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Value is a Decimal here as well and is bounded by this control's own Minimum and Maximum.
+    ''' </summary>
+    Friend WithEvents qpayTimeOut As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents fpPrinterSelected As System.Windows.Forms.RadioButton
+    Friend WithEvents eftposPrinterSelected As System.Windows.Forms.RadioButton
+    Friend WithEvents automaticAllVoid As System.Windows.Forms.CheckBox
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents closeFiscal As System.Windows.Forms.CheckBox
+
+#Region "Definition"
+
+    Dim sPath As String
+
+    ''' <summary>
+    ''' These codes run from 1000 to 1057 with no gaps or repeats, one per routine, so a reported
+    ''' number points to a single routine. A new routine should take the next free value rather than
+    ''' reuse one.
+    ''' </summary>
+    Private Const ERROR_Form0_Main_Load As Integer = 1000
+    Private Const ERROR_Form0_Main_Activate As Integer = 1001
+    Private Const ERROR_Prn1_Installed_CheckedChanged As Integer = 1002
+    Private Const ERROR_Prn2_Installed_CheckedChanged As Integer = 1003
+    Private Const ERROR_Prn3_Installed_CheckedChanged As Integer = 1004
+    Private Const ERROR_Prn4_Installed_CheckedChanged As Integer = 1005
+    Private Const ERROR_SingleShot_CheckedChanged As Integer = 1006
+    Private Const ERROR_FreeRunning_CheckedChanged As Integer = 1007
+    Private Const ERROR_ApplyButton_Click As Integer = 1008
+    Private Const ERROR_ExitButtom_Click As Integer = 1009
+    Private Const ERROR_OkButton_Click As Integer = 1010
+    Private Const ERROR_Write_XmlSettingFile As Integer = 1011
+    Private Const ERROR_Read_XmlSettingFile As Integer = 1012
+    Private Const ERROR_Read_EpsonFp2Config_Xml As Integer = 1013
+    Private Const ERROR_ComButton1_CheckedChanged As Integer = 1014
+    Private Const ERROR_TcpIpButton1_CheckedChanged As Integer = 1015
+    Private Const ERROR_ComButton2_CheckedChanged As Integer = 1016
+    Private Const ERROR_TcpIpButton2_CheckedChanged As Integer = 1017
+    Private Const ERROR_ComButton3_CheckedChanged As Integer = 1018
+    Private Const ERROR_TcpIpButton3_CheckedChanged As Integer = 1019
+    Private Const ERROR_ComButton4_CheckedChanged As Integer = 1020
+    Private Const ERROR_TcpIpButton4_CheckedChanged As Integer = 1021
+    Private Const ERROR_ExtensionTxt_CheckedChanged As Integer = 1022
+    Private Const ERROR_ExtensionXml_CheckedChanged As Integer = 1023
+    Private Const ERROR_CheckEnabled_CheckedChanged As Integer = 1024
+    Private Const ERROR_OutputFileManagement_CheckedChanged As Integer = 1025
+    Private Const ERROR_InputLogFileManagement_CheckedChanged As Integer = 1026
+    Private Const ERROR_OutputLogFileManagement_CheckedChanged As Integer = 1027
+    Private Const ERROR_ClosureLogFileManagement_CheckedChanged As Integer = 1028
+    Private Const ERROR_EnableMsgBox_CheckedChanged As Integer = 1029
+    Private Const ERROR_Prn1_FP90_CheckedChanged As Integer = 1030
+    Private Const ERROR_Prn2_FP90_CheckedChanged As Integer = 1031
+    Private Const ERROR_Prn3_FP90_CheckedChanged As Integer = 1032
+    Private Const ERROR_Prn4_FP90_CheckedChanged As Integer = 1033
+    Private Const ERROR_FileCheckRequired_CheckedChanged As Integer = 1034
+    Private Const ERROR_checkEFTPOS_CheckedChanged As Integer = 1035
+    Private Const ERROR_querciaEFTPOS_CheckedChanged As Integer = 1036
+    Private Const ERROR_LanguageComboBox_SelectedIndexChanged As Integer = 1037
+    Private Const ERROR_countryComboBox_SelectedIndexChanged As Integer = 1038
+    Private Const ERROR_epsonFormat_CheckedChanged As Integer = 1039
+    Private Const ERROR_ditronFormat_CheckedChanged As Integer = 1040
+    Private Const ERROR_ShowPrinterInstalledMsgBox As Integer = 1041
+    Private Const ERROR_ShowNoSetUpMessage As Integer = 1042
+    Private Const ERROR_SetPrn1_Communication As Integer = 1043
+    Private Const ERROR_SetPrn2_Communication As Integer = 1044
+    Private Const ERROR_SetPrn3_Communication As Integer = 1045
+    Private Const ERROR_SetPrn4_Communication As Integer = 1046
+    Private Const ERROR_UsbSelect1_CheckedChanged As Integer = 1047
+    Private Const ERROR_UsbSelect2_CheckedChanged As Integer = 1048
+    Private Const ERROR_UsbSelect3_CheckedChanged As Integer = 1049
+    Private Const ERROR_UsbSelect4_CheckedChanged As Integer = 1050
+    Private Const ERROR_EnableComSetting As Integer = 1051
+    Private Const ERROR_initCommunicationTabs As Integer = 1052
+    Private Const ERROR_EnaNearToEndPaperMsg_CheckedChanged As Integer = 1053
+    Private Const ERROR_commTest1_Click As Integer = 1054
+    Private Const ERROR_commTest2_Click As Integer = 1055
+    Private Const ERROR_commTest3_Click As Integer = 1056
+    Private Const ERROR_commTest4_Click As Integer = 1057
+
+#End Region
+
+#Region "Variables"
+
+    ''' <summary>
+    ''' Dim at class level makes these fields Private, unlike the Public ones below. The Booleans
+    ''' start as False.
+    ''' </summary>
+    Dim CollectingXmlData As Boolean
+    Dim MessageFP90FwRel As Boolean
+    Public EpsonFp2ConfigSetting As Boolean
+    ''' <summary>
+    ''' These Public strings start as Nothing, not as an empty string. Code that reads them before
+    ''' they are assigned must handle Nothing.
+    ''' </summary>
+    Public EpsonFp2CommModality As String
+    Public currentLanguage As String
+    Dim commSetUpDisabled As Boolean
+
+    ''' <summary>
+    ''' Both strings are Nothing until assigned.
+    ''' </summary>
+    Dim EpsonFpMateConfigVersion As String
+    Dim EpsonFp2ControlVersion As String
+
+
+#End Region
+
+#Region "Form Properties"
+
+    ''' <summary>
+    ''' This field is declared without a value, so it starts as False. Any check on it treats the
+    ''' user as not an administrator until it is set.
+    ''' </summary>
+    Dim administratorUser As Boolean
+#End Region
+
+End Class
