@@ -303,4 +303,12 @@ Partial Public Class Form0_Main
     Dim administratorUser As Boolean
 #End Region
 
+#Region "Form Events"
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+#End Region
+
 End Class
