@@ -309,6 +309,109 @@ Partial Public Class Form0_Main
         InitializeComponent()
     End Sub
 
+    Private Sub Form0_Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Try
+            sPath = My.Application.Info.DirectoryPath
+            EpsonFpMateConfigVersion = GetType(Form0_Main).Assembly.GetName().Version.ToString()
+            EpsonFp2ControlVersion = GetType(AxEpsonFP2.AxEpsonFPControl).Assembly.GetName().Version.ToString()
+            Me.countryComboBox.Items.AddRange(New Object() {"Greece", "Italy"})
+            Me.LanguageComboBox.Items.AddRange(New Object() {"English", "Italian", "Greek"})
+
+            Read_XmlSettingFile()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_Form0_Main_Load, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ApplyButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ApplyButton.Click
+        Try
+            Write_XmlSettingFile()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ApplyButton_Click, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub OkButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OkButton.Click
+        Try
+            Write_XmlSettingFile()
+            Me.Close()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_OkButton_Click, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ExitButtom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitButtom.Click
+        Try
+            Me.Close()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ExitButtom_Click, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Xml Files"
+
+    ''' <summary>
+    ''' Writes EpsonFpMate.xml: one element per input control, named as the control, holding its value.
+    ''' </summary>
+    Private Sub Write_XmlSettingFile()
+        Try
+            Dim xmlDoc As New XmlDocument()
+            Dim root As XmlElement = xmlDoc.AppendChild(xmlDoc.CreateElement("EpsonFpMate"))
+            Dim pending As New Queue(Of Control)(Me.Controls.Cast(Of Control)())
+            While pending.Count > 0
+                Dim ctrl As Control = pending.Dequeue()
+                If TypeOf ctrl Is CheckBox Then
+                    root.AppendChild(xmlDoc.CreateElement(ctrl.Name)).InnerText = CType(ctrl, CheckBox).Checked.ToString()
+                ElseIf TypeOf ctrl Is RadioButton Then
+                    root.AppendChild(xmlDoc.CreateElement(ctrl.Name)).InnerText = CType(ctrl, RadioButton).Checked.ToString()
+                ElseIf TypeOf ctrl Is NumericUpDown Then
+                    root.AppendChild(xmlDoc.CreateElement(ctrl.Name)).InnerText = CType(ctrl, NumericUpDown).Value.ToString()
+                ElseIf TypeOf ctrl Is TextBox OrElse TypeOf ctrl Is ComboBox Then
+                    root.AppendChild(xmlDoc.CreateElement(ctrl.Name)).InnerText = ctrl.Text
+                Else
+                    For Each child As Control In ctrl.Controls
+                        pending.Enqueue(child)
+                    Next
+                End If
+            End While
+            xmlDoc.Save(IO.Path.Combine(sPath, "EpsonFpMate.xml"))
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_Write_XmlSettingFile, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads EpsonFpMate.xml, where it exists, into the controls that its elements name.
+    ''' </summary>
+    Private Sub Read_XmlSettingFile()
+        Try
+            Dim settingFile As String = IO.Path.Combine(sPath, "EpsonFpMate.xml")
+            If Not IO.File.Exists(settingFile) Then Exit Sub
+            CollectingXmlData = True
+            Dim xmlDoc As New XmlDocument()
+            xmlDoc.Load(settingFile)
+            For Each setting As XmlElement In xmlDoc.DocumentElement.SelectNodes("*")
+                Dim found() As Control = Me.Controls.Find(setting.Name, True)
+                If found.Length = 0 Then Continue For
+                If TypeOf found(0) Is CheckBox Then
+                    CType(found(0), CheckBox).Checked = CBool(setting.InnerText)
+                ElseIf TypeOf found(0) Is RadioButton Then
+                    CType(found(0), RadioButton).Checked = CBool(setting.InnerText)
+                ElseIf TypeOf found(0) Is NumericUpDown Then
+                    CType(found(0), NumericUpDown).Value = CDec(setting.InnerText)
+                ElseIf TypeOf found(0) Is TextBox OrElse TypeOf found(0) Is ComboBox Then
+                    found(0).Text = setting.InnerText
+                End If
+            Next
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_Read_XmlSettingFile, Err.Number, ex.Message)
+        Finally
+            CollectingXmlData = False
+        End Try
+    End Sub
+
 #End Region
 
 End Class
