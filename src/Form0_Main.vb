@@ -317,7 +317,9 @@ Partial Public Class Form0_Main
             Me.countryComboBox.Items.AddRange(New Object() {"Greece", "Italy"})
             Me.LanguageComboBox.Items.AddRange(New Object() {"English", "Italian", "Greek"})
 
+            Read_EpsonFp2Config_Xml()
             Read_XmlSettingFile()
+            initCommunicationTabs()
         Catch ex As Exception
             showRunTimeErrorMegBox(ERROR_Form0_Main_Load, Err.Number, ex.Message)
         End Try
@@ -409,6 +411,273 @@ Partial Public Class Form0_Main
             showRunTimeErrorMegBox(ERROR_Read_XmlSettingFile, Err.Number, ex.Message)
         Finally
             CollectingXmlData = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Where EpsonFp2Config.xml exists, the EpsonFP2 control's configuration holds the printers'
+    ''' communication set-up.
+    ''' </summary>
+    Private Sub Read_EpsonFp2Config_Xml()
+        Try
+            Dim configFile As String = IO.Path.Combine(sPath, "EpsonFp2Config.xml")
+            If Not IO.File.Exists(configFile) Then Exit Sub
+            Dim xmlDoc As New XmlDocument()
+            xmlDoc.Load(configFile)
+            EpsonFp2ConfigSetting = True
+            EpsonFp2CommModality = xmlDoc.SelectSingleNode("/EpsonFp2Config/CommModality").InnerText
+            commSetUpDisabled = True
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_Read_EpsonFp2Config_Xml, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Printer Communication"
+
+    Private Sub Prn1_Installed_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Prn1_Installed.CheckedChanged
+        Try
+            Me.PrnModelBox1.Visible = Me.Prn1_Installed.Checked
+            Me.ComBox1.Visible = Me.Prn1_Installed.Checked
+            Me.CashNumBox1.Visible = Me.Prn1_Installed.Checked
+            Me.commTest1.Visible = Me.Prn1_Installed.Checked
+            SetPrn1_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_Prn1_Installed_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ComButton1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComSelect1.CheckedChanged
+        Try
+            SetPrn1_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ComButton1_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TcpIpButton1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LanSelect1.CheckedChanged
+        Try
+            SetPrn1_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_TcpIpButton1_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub UsbSelect1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UsbSelect1.CheckedChanged
+        Try
+            SetPrn1_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_UsbSelect1_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the groups of printer 1's chosen link, while printer 1 is installed.
+    ''' </summary>
+    Private Sub SetPrn1_Communication()
+        Try
+            Me.ComPortBox1.Visible = Me.Prn1_Installed.Checked And Me.ComSelect1.Checked
+            Me.BaudRateBox1.Visible = Me.Prn1_Installed.Checked And Me.ComSelect1.Checked
+            Me.TcpIpAddr1.Visible = Me.Prn1_Installed.Checked And Me.LanSelect1.Checked
+            Me.TcpIpPortBox1.Visible = Me.Prn1_Installed.Checked And Me.LanSelect1.Checked
+            Me.usbPrinter1.Visible = Me.Prn1_Installed.Checked And Me.UsbSelect1.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_SetPrn1_Communication, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Prn2_Installed_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Prn2_Installed.CheckedChanged
+        Try
+            Me.PrnModelBox2.Visible = Me.Prn2_Installed.Checked
+            Me.ComBox2.Visible = Me.Prn2_Installed.Checked
+            Me.CashNumBox2.Visible = Me.Prn2_Installed.Checked
+            Me.commTest2.Visible = Me.Prn2_Installed.Checked
+            SetPrn2_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_Prn2_Installed_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ComButton2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComSelect2.CheckedChanged
+        Try
+            SetPrn2_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ComButton2_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TcpIpButton2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LanSelect2.CheckedChanged
+        Try
+            SetPrn2_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_TcpIpButton2_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub UsbSelect2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UsbSelect2.CheckedChanged
+        Try
+            SetPrn2_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_UsbSelect2_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the groups of printer 2's chosen link, while printer 2 is installed.
+    ''' </summary>
+    Private Sub SetPrn2_Communication()
+        Try
+            Me.ComPortBox2.Visible = Me.Prn2_Installed.Checked And Me.ComSelect2.Checked
+            Me.BaudRateBox2.Visible = Me.Prn2_Installed.Checked And Me.ComSelect2.Checked
+            Me.TcpIpAddr2.Visible = Me.Prn2_Installed.Checked And Me.LanSelect2.Checked
+            Me.TcpIpPortBox2.Visible = Me.Prn2_Installed.Checked And Me.LanSelect2.Checked
+            Me.usbPrinter2.Visible = Me.Prn2_Installed.Checked And Me.UsbSelect2.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_SetPrn2_Communication, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Prn3_Installed_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Prn3_Installed.CheckedChanged
+        Try
+            Me.PrnModelBox3.Visible = Me.Prn3_Installed.Checked
+            Me.ComBox3.Visible = Me.Prn3_Installed.Checked
+            Me.CashNumBox3.Visible = Me.Prn3_Installed.Checked
+            Me.commTest3.Visible = Me.Prn3_Installed.Checked
+            SetPrn3_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_Prn3_Installed_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ComButton3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComSelect3.CheckedChanged
+        Try
+            SetPrn3_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ComButton3_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TcpIpButton3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LanSelect3.CheckedChanged
+        Try
+            SetPrn3_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_TcpIpButton3_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub UsbSelect3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UsbSelect3.CheckedChanged
+        Try
+            SetPrn3_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_UsbSelect3_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the groups of printer 3's chosen link, while printer 3 is installed.
+    ''' </summary>
+    Private Sub SetPrn3_Communication()
+        Try
+            Me.ComPortBox3.Visible = Me.Prn3_Installed.Checked And Me.ComSelect3.Checked
+            Me.BaudRateBox3.Visible = Me.Prn3_Installed.Checked And Me.ComSelect3.Checked
+            Me.TcpIpAddr3.Visible = Me.Prn3_Installed.Checked And Me.LanSelect3.Checked
+            Me.TcpIpPortBox3.Visible = Me.Prn3_Installed.Checked And Me.LanSelect3.Checked
+            Me.usbPrinter3.Visible = Me.Prn3_Installed.Checked And Me.UsbSelect3.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_SetPrn3_Communication, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Prn4_Installed_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Prn4_Installed.CheckedChanged
+        Try
+            Me.PrnModelBox4.Visible = Me.Prn4_Installed.Checked
+            Me.ComBox4.Visible = Me.Prn4_Installed.Checked
+            Me.CashNumBox4.Visible = Me.Prn4_Installed.Checked
+            Me.commTest4.Visible = Me.Prn4_Installed.Checked
+            SetPrn4_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_Prn4_Installed_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ComButton4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComSelect4.CheckedChanged
+        Try
+            SetPrn4_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ComButton4_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub TcpIpButton4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LanSelect4.CheckedChanged
+        Try
+            SetPrn4_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_TcpIpButton4_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub UsbSelect4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles UsbSelect4.CheckedChanged
+        Try
+            SetPrn4_Communication()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_UsbSelect4_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the groups of printer 4's chosen link, while printer 4 is installed.
+    ''' </summary>
+    Private Sub SetPrn4_Communication()
+        Try
+            Me.ComPortBox4.Visible = Me.Prn4_Installed.Checked And Me.ComSelect4.Checked
+            Me.BaudRateBox4.Visible = Me.Prn4_Installed.Checked And Me.ComSelect4.Checked
+            Me.TcpIpAddr4.Visible = Me.Prn4_Installed.Checked And Me.LanSelect4.Checked
+            Me.TcpIpPortBox4.Visible = Me.Prn4_Installed.Checked And Me.LanSelect4.Checked
+            Me.usbPrinter4.Visible = Me.Prn4_Installed.Checked And Me.UsbSelect4.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_SetPrn4_Communication, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub EnableComSetting()
+        Try
+            For Each box As GroupBox In New GroupBox() {Me.ComBox1, Me.ComPortBox1, Me.BaudRateBox1, Me.TcpIpAddr1, Me.TcpIpPortBox1, Me.usbPrinter1,
+                                                        Me.ComBox2, Me.ComPortBox2, Me.BaudRateBox2, Me.TcpIpAddr2, Me.TcpIpPortBox2, Me.usbPrinter2,
+                                                        Me.ComBox3, Me.ComPortBox3, Me.BaudRateBox3, Me.TcpIpAddr3, Me.TcpIpPortBox3, Me.usbPrinter3,
+                                                        Me.ComBox4, Me.ComPortBox4, Me.BaudRateBox4, Me.TcpIpAddr4, Me.TcpIpPortBox4, Me.usbPrinter4}
+                box.Enabled = Not commSetUpDisabled
+            Next
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_EnableComSetting, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ShowNoSetUpMessage()
+        Try
+            Dim message As String = ""
+            If commSetUpDisabled Then
+                message = "The communication set-up is held by the EpsonFP2 configuration (CommModality: " & EpsonFp2CommModality & ")."
+            End If
+            Me.noSetUpMessage1.Text = message
+            Me.noSetUpMessage2.Text = message
+            Me.noSetUpMessage3.Text = message
+            Me.noSetUpMessage4.Text = message
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ShowNoSetUpMessage, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub initCommunicationTabs()
+        Try
+            Prn1_Installed_CheckedChanged(Nothing, Nothing)
+            Prn2_Installed_CheckedChanged(Nothing, Nothing)
+            Prn3_Installed_CheckedChanged(Nothing, Nothing)
+            Prn4_Installed_CheckedChanged(Nothing, Nothing)
+            EnableComSetting()
+            ShowNoSetUpMessage()
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_initCommunicationTabs, Err.Number, ex.Message)
         End Try
     End Sub
 
