@@ -487,6 +487,14 @@ Partial Public Class Form0_Main
         End Try
     End Sub
 
+    Private Sub commTest1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles commTest1.Click
+        Try
+            TestPrinterCommunication(Me.ComBox1, Me.Prn1_Com, Me.BaudRateBox1, Me.TextTcpIpAddr1, Me.TextTcpIpPort1, Me.usbPrinterSn1)
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_commTest1_Click, Err.Number, ex.Message)
+        End Try
+    End Sub
+
     Private Sub Prn2_Installed_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Prn2_Installed.CheckedChanged
         Try
             Me.PrnModelBox2.Visible = Me.Prn2_Installed.Checked
@@ -535,6 +543,14 @@ Partial Public Class Form0_Main
             Me.usbPrinter2.Visible = Me.Prn2_Installed.Checked And Me.UsbSelect2.Checked
         Catch ex As Exception
             showRunTimeErrorMegBox(ERROR_SetPrn2_Communication, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub commTest2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles commTest2.Click
+        Try
+            TestPrinterCommunication(Me.ComBox2, Me.Prn2_Com, Me.BaudRateBox2, Me.TextTcpIpAddr2, Me.TextTcpIpPort2, Me.usbPrinterSn2)
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_commTest2_Click, Err.Number, ex.Message)
         End Try
     End Sub
 
@@ -589,6 +605,14 @@ Partial Public Class Form0_Main
         End Try
     End Sub
 
+    Private Sub commTest3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles commTest3.Click
+        Try
+            TestPrinterCommunication(Me.ComBox3, Me.Prn3_Com, Me.BaudRateBox3, Me.TextTcpIpAddr3, Me.TextTcpIpPort3, Me.usbPrinterSn3)
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_commTest3_Click, Err.Number, ex.Message)
+        End Try
+    End Sub
+
     Private Sub Prn4_Installed_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Prn4_Installed.CheckedChanged
         Try
             Me.PrnModelBox4.Visible = Me.Prn4_Installed.Checked
@@ -640,6 +664,14 @@ Partial Public Class Form0_Main
         End Try
     End Sub
 
+    Private Sub commTest4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles commTest4.Click
+        Try
+            TestPrinterCommunication(Me.ComBox4, Me.Prn4_Com, Me.BaudRateBox4, Me.TextTcpIpAddr4, Me.TextTcpIpPort4, Me.usbPrinterSn4)
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_commTest4_Click, Err.Number, ex.Message)
+        End Try
+    End Sub
+
     Private Sub EnableComSetting()
         Try
             For Each box As GroupBox In New GroupBox() {Me.ComBox1, Me.ComPortBox1, Me.BaudRateBox1, Me.TcpIpAddr1, Me.TcpIpPortBox1, Me.usbPrinter1,
@@ -679,6 +711,23 @@ Partial Public Class Form0_Main
         Catch ex As Exception
             showRunTimeErrorMegBox(ERROR_initCommunicationTabs, Err.Number, ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Has AxEpsonFPControl open and close a printer's link as its tab sets it, and shows the result.
+    ''' Called by commTest1_Click .. commTest4_Click, which report its errors.
+    ''' </summary>
+    Private Sub TestPrinterCommunication(ByVal comBox As GroupBox, ByVal comPort As NumericUpDown, ByVal baudRateBox As GroupBox,
+                                         ByVal tcpIpAddr As TextBox, ByVal tcpIpPort As TextBox, ByVal usbPrinterSn As TextBox)
+        Dim checkedText = Function(box As GroupBox) box.Controls.OfType(Of RadioButton)().Where(Function(r) r.Checked).Select(Function(r) r.Text).FirstOrDefault()
+        Dim result As Integer = Me.AxEpsonFPControl.OpenLink(checkedText(comBox), CInt(comPort.Value), CInt(Val(checkedText(baudRateBox))),
+                                                             tcpIpAddr.Text, tcpIpPort.Text, usbPrinterSn.Text)
+        Me.AxEpsonFPControl.CloseLink()
+        If result = 0 Then
+            MsgBox("Printer communication OK", MsgBoxStyle.Information)
+        Else
+            MsgBox("Printer communication error " & result & ": " & Me.AxEpsonFPControl.ErrorDescription, MsgBoxStyle.Exclamation)
+        End If
     End Sub
 
 #End Region
