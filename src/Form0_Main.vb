@@ -320,6 +320,19 @@ Partial Public Class Form0_Main
             Read_EpsonFp2Config_Xml()
             Read_XmlSettingFile()
             initCommunicationTabs()
+
+            ' The option rules hold for the loaded values, changed or not.
+            ExtensionTxt_CheckedChanged(Nothing, Nothing)
+            CheckEnabled_CheckedChanged(Nothing, Nothing)
+            OutputFileManagement_CheckedChanged(Nothing, Nothing)
+            InputLogFileManagement_CheckedChanged(Nothing, Nothing)
+            OutputLogFileManagement_CheckedChanged(Nothing, Nothing)
+            ClosureLogFileManagement_CheckedChanged(Nothing, Nothing)
+            EnableMsgBox_CheckedChanged(Nothing, Nothing)
+            EnaNearToEndPaperMsg_CheckedChanged(Nothing, Nothing)
+            checkEFTPOS_CheckedChanged(Nothing, Nothing)
+            countryComboBox_SelectedIndexChanged(Nothing, Nothing)
+            LanguageComboBox_SelectedIndexChanged(Nothing, Nothing)
         Catch ex As Exception
             showRunTimeErrorMegBox(ERROR_Form0_Main_Load, Err.Number, ex.Message)
         End Try
@@ -728,6 +741,152 @@ Partial Public Class Form0_Main
         Else
             MsgBox("Printer communication error " & result & ": " & Me.AxEpsonFPControl.ErrorDescription, MsgBoxStyle.Exclamation)
         End If
+    End Sub
+
+#End Region
+
+#Region "Options"
+
+    ''' <summary>
+    ''' The Txt file format applies to .Txt files only, and the separator to the EpsonFpMate format only:
+    ''' D Type and XML have their own.
+    ''' </summary>
+    Private Sub ExtensionTxt_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ExtensionTxt.CheckedChanged
+        Try
+            Me.fileFormatBox.Enabled = Me.ExtensionTxt.Checked
+            Me.SeparatorBox.Enabled = Me.ExtensionTxt.Checked And Me.epsonFormat.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ExtensionTxt_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ExtensionXml_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ExtensionXml.CheckedChanged
+        Try
+            Me.fileFormatBox.Enabled = Me.ExtensionTxt.Checked
+            Me.SeparatorBox.Enabled = Me.ExtensionTxt.Checked And Me.epsonFormat.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ExtensionXml_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub epsonFormat_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles epsonFormat.CheckedChanged
+        Try
+            Me.fileFormatBox.Enabled = Me.ExtensionTxt.Checked
+            Me.SeparatorBox.Enabled = Me.ExtensionTxt.Checked And Me.epsonFormat.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_epsonFormat_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ditronFormat_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ditronFormat.CheckedChanged
+        Try
+            Me.fileFormatBox.Enabled = Me.ExtensionTxt.Checked
+            Me.SeparatorBox.Enabled = Me.ExtensionTxt.Checked And Me.epsonFormat.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ditronFormat_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CheckEnabled_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckEnabled.CheckedChanged
+        Try
+            Me.CheckModeBox.Enabled = Me.CheckEnabled.Checked
+            Me.txtExtCheck.Enabled = Me.CheckEnabled.Checked
+            Me.FileCheckRequired.Enabled = Me.CheckEnabled.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_CheckEnabled_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub OutputFileManagement_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles OutputFileManagement.CheckedChanged
+        Try
+            Me.OutputFilePath.Enabled = Me.OutputFileManagement.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_OutputFileManagement_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub InputLogFileManagement_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles InputLogFileManagement.CheckedChanged
+        Try
+            Me.InputLogFilePath.Enabled = Me.InputLogFileManagement.Checked
+            Me.InputLogFileName.Enabled = Me.InputLogFileManagement.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_InputLogFileManagement_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub OutputLogFileManagement_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles OutputLogFileManagement.CheckedChanged
+        Try
+            Me.OutputLogFilePath.Enabled = Me.OutputLogFileManagement.Checked
+            Me.OutputLogFileName.Enabled = Me.OutputLogFileManagement.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_OutputLogFileManagement_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ClosureLogFileManagement_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ClosureLogFileManagement.CheckedChanged
+        Try
+            Me.ClosureLogFilePath.Enabled = Me.ClosureLogFileManagement.Checked
+            Me.ClosureLogFileName.Enabled = Me.ClosureLogFileManagement.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_ClosureLogFileManagement_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub EnableMsgBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles EnableMsgBox.CheckedChanged
+        Try
+            Me.paperNearToEndBox.Visible = Me.EnableMsgBox.Checked
+            Me.EnaNearToEndPaperMsg.Visible = Me.EnableMsgBox.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_EnableMsgBox_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub EnaNearToEndPaperMsg_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles EnaNearToEndPaperMsg.CheckedChanged
+        Try
+            Me.restricted.Enabled = Me.EnaNearToEndPaperMsg.Checked
+            Me.always.Enabled = Me.EnaNearToEndPaperMsg.Checked
+            Me.lblRollReplaceTime.Visible = Me.EnaNearToEndPaperMsg.Checked
+            Me.rollReplaceTime.Visible = Me.EnaNearToEndPaperMsg.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_EnaNearToEndPaperMsg_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub checkEFTPOS_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles checkEFTPOS.CheckedChanged
+        Try
+            Me.selEFTPOS.Enabled = Me.checkEFTPOS.Checked
+            Me.qPayCommParam.Enabled = Me.checkEFTPOS.Checked And Me.querciaEFTPOS.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_checkEFTPOS_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub querciaEFTPOS_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles querciaEFTPOS.CheckedChanged
+        Try
+            Me.qPayCommParam.Enabled = Me.checkEFTPOS.Checked And Me.querciaEFTPOS.Checked
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_querciaEFTPOS_CheckedChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub countryComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles countryComboBox.SelectedIndexChanged
+        Try
+            Me.GreeceCountry.Visible = (Me.countryComboBox.Text = "Greece")
+            Me.ItalyCountry.Visible = (Me.countryComboBox.Text = "Italy")
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_countryComboBox_SelectedIndexChanged, Err.Number, ex.Message)
+        End Try
+    End Sub
+
+    Private Sub LanguageComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LanguageComboBox.SelectedIndexChanged
+        Try
+            currentLanguage = Me.LanguageComboBox.Text
+            Me.UkLan.Visible = (currentLanguage = "English")
+            Me.ItalyLan.Visible = (currentLanguage = "Italian")
+            Me.GreeceLan.Visible = (currentLanguage = "Greek")
+        Catch ex As Exception
+            showRunTimeErrorMegBox(ERROR_LanguageComboBox_SelectedIndexChanged, Err.Number, ex.Message)
+        End Try
     End Sub
 
 #End Region
