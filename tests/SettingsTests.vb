@@ -45,6 +45,7 @@ Public Class SettingsTests
 
         Assert.True(Form.Prn1_Installed.Checked)
         Assert.Equal("abc*", Form.InputFileName.Text)
+        Assert.Equal("", Form.InputFilePath.Text)
         Assert.Equal("Italian", Form.LanguageComboBox.Text)
         Assert.Equal(120D, Form.rollReplaceTime.Value)
         Assert.Empty(Messages)
