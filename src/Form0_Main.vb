@@ -321,14 +321,12 @@ Partial Public Class Form0_Main
             Read_XmlSettingFile()
             initCommunicationTabs()
 
-            ' The option rules hold for the loaded values, changed or not.
-            ExtensionTxt_CheckedChanged(Nothing, Nothing)
+            ' The rules that the designer's values do not follow, whether loading changed them or not.
             CheckEnabled_CheckedChanged(Nothing, Nothing)
             OutputFileManagement_CheckedChanged(Nothing, Nothing)
             InputLogFileManagement_CheckedChanged(Nothing, Nothing)
             OutputLogFileManagement_CheckedChanged(Nothing, Nothing)
             ClosureLogFileManagement_CheckedChanged(Nothing, Nothing)
-            EnableMsgBox_CheckedChanged(Nothing, Nothing)
             EnaNearToEndPaperMsg_CheckedChanged(Nothing, Nothing)
             checkEFTPOS_CheckedChanged(Nothing, Nothing)
             countryComboBox_SelectedIndexChanged(Nothing, Nothing)

@@ -5,6 +5,7 @@ Public Class OptionTests
     <Fact>
     Public Sub InputOptionsFollowTheExtensionTheFormatAndTheCheck()
         StartProgram()
+        Assert.False(Form.fileFormatBox.Enabled OrElse Form.SeparatorBox.Enabled)
         Form.ExtensionXml.Checked = True
         Assert.False(Form.fileFormatBox.Enabled)
         Assert.False(Form.SeparatorBox.Enabled)
