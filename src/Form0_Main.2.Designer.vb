@@ -1758,7 +1758,7 @@ Partial Public Class Form0_Main
         Me.noSetUpMessage3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.noSetUpMessage3.Location = New System.Drawing.Point(16, 224)
         Me.noSetUpMessage3.Name = "noSetUpMessage3"
-        Me.noSetUpMessage3.Size = New System.Drawing.Size(16, 230)
+        Me.noSetUpMessage3.Size = New System.Drawing.Size(448, 88)
         Me.noSetUpMessage3.TabIndex = 11
         'usbPrinter3
         Me.usbPrinter3.Controls.Add(Me.Label9)
