@@ -70,9 +70,9 @@ Public Class PrinterTabTests
         StartProgram()
 
         For Each n In Printers
-            Assert.Contains("EpsonFP2 configuration", Find(Of Label)("noSetUpMessage" & n).Text)
-            Assert.Contains("ETHERNET", Find(Of Label)("noSetUpMessage" & n).Text)
             Dim message = Find(Of Label)("noSetUpMessage" & n)
+            Assert.Contains("EpsonFP2 configuration", message.Text)
+            Assert.Contains("ETHERNET", message.Text)
             Assert.True(message.Bottom <= message.Parent.ClientSize.Height, "message " & n & " runs past its tab")
             Assert.True(TextRenderer.MeasureText(message.Text, message.Font, New Drawing.Size(message.Width, 0), TextFormatFlags.WordBreak).Height <= message.Height, "message " & n & " is clipped")
             For Each box In {"ComBox", "ComPortBox", "BaudRateBox", "TcpIpAddr", "TcpIpPortBox", "usbPrinter"}
